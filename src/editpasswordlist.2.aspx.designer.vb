@@ -1,0 +1,931 @@
+Namespace ASP
+Partial Public Class passwords_shared_editpasswordlist_aspx
+    Inherits Global.passwords_shared_editpasswordlist
+
+    '''<summary>
+    '''__BuildControlPasswordListDetailsPage control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlPasswordListDetailsPage() As Global.Telerik.Web.UI.RadPageView
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+
+        Me.PasswordListDetailsPage = New Global.Telerik.Web.UI.RadPageView
+        __ctrl = Me.PasswordListDetailsPage
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "PasswordListDetailsPage"
+        Dim __ctrl1 As Global.System.Web.UI.LiteralControl
+        __ctrl1 = Me.__BuildControl__control33
+
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Dim __ctrl2 As Global.System.Web.UI.WebControls.Image
+        __ctrl2 = Me.__BuildControlImage14
+
+        __parser.AddParsedSubObject(__ctrl2)
+
+        Dim __ctrl3 As Global.System.Web.UI.LiteralControl
+        __ctrl3 = Me.__BuildControl__control34
+
+        __parser.AddParsedSubObject(__ctrl3)
+
+        Dim __ctrl4 As Global.System.Web.UI.WebControls.Label
+        __ctrl4 = Me.__BuildControlLabel12
+
+        __parser.AddParsedSubObject(__ctrl4)
+
+        Dim __ctrl5 As Global.System.Web.UI.LiteralControl
+        __ctrl5 = Me.__BuildControl__control35
+
+        __parser.AddParsedSubObject(__ctrl5)
+
+        Dim __ctrl6 As Global.System.Web.UI.WebControls.ImageButton
+        __ctrl6 = Me.__BuildControlSitesImage
+
+        __parser.AddParsedSubObject(__ctrl6)
+
+        Dim __ctrl7 As Global.System.Web.UI.LiteralControl
+        __ctrl7 = Me.__BuildControl__control36
+
+        __parser.AddParsedSubObject(__ctrl7)
+
+        Dim __ctrl8 As Global.System.Web.UI.WebControls.Label
+        __ctrl8 = Me.__BuildControlSiteLocation
+
+        __parser.AddParsedSubObject(__ctrl8)
+
+        Dim __ctrl9 As Global.System.Web.UI.LiteralControl
+        __ctrl9 = Me.__BuildControl__control37
+
+        __parser.AddParsedSubObject(__ctrl9)
+
+        Dim __ctrl10 As Global.System.Web.UI.WebControls.Label
+        __ctrl10 = Me.__BuildControlLabel1
+
+        __parser.AddParsedSubObject(__ctrl10)
+
+        Dim __ctrl11 As Global.System.Web.UI.LiteralControl
+        __ctrl11 = Me.__BuildControl__control38
+
+        __parser.AddParsedSubObject(__ctrl11)
+
+        Dim __ctrl12 As Global.System.Web.UI.WebControls.TextBox
+        __ctrl12 = Me.__BuildControlPasswordList
+
+        __parser.AddParsedSubObject(__ctrl12)
+
+        Dim __ctrl13 As Global.System.Web.UI.LiteralControl
+        __ctrl13 = Me.__BuildControl__control39
+
+        __parser.AddParsedSubObject(__ctrl13)
+
+        Dim __ctrl14 As Global.System.Web.UI.WebControls.Label
+        __ctrl14 = Me.__BuildControlLabel3
+
+        __parser.AddParsedSubObject(__ctrl14)
+
+        Dim __ctrl15 As Global.System.Web.UI.LiteralControl
+        __ctrl15 = Me.__BuildControl__control40
+
+        __parser.AddParsedSubObject(__ctrl15)
+
+        Dim __ctrl16 As Global.System.Web.UI.WebControls.TextBox
+        __ctrl16 = Me.__BuildControlDescription
+
+        __parser.AddParsedSubObject(__ctrl16)
+
+        Dim __ctrl17 As Global.System.Web.UI.LiteralControl
+        __ctrl17 = Me.__BuildControl__control41
+
+        __parser.AddParsedSubObject(__ctrl17)
+
+        Dim __ctrl18 As Global.System.Web.UI.WebControls.Label
+        __ctrl18 = Me.__BuildControlLabel4
+
+        __parser.AddParsedSubObject(__ctrl18)
+
+        Dim __ctrl19 As Global.System.Web.UI.LiteralControl
+        __ctrl19 = Me.__BuildControl__control42
+
+        __parser.AddParsedSubObject(__ctrl19)
+
+        Dim __ctrl20 As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl20 = Me.__BuildControlNodeImagePanel
+
+        __parser.AddParsedSubObject(__ctrl20)
+
+        Dim __ctrl21 As Global.System.Web.UI.LiteralControl
+        __ctrl21 = Me.__BuildControl__control49
+
+        __parser.AddParsedSubObject(__ctrl21)
+
+        Dim __ctrl22 As Global.System.Web.UI.WebControls.Label
+        __ctrl22 = Me.__BuildControlLabel5
+
+        __parser.AddParsedSubObject(__ctrl22)
+
+        Dim __ctrl23 As Global.System.Web.UI.LiteralControl
+        __ctrl23 = Me.__BuildControl__control50
+
+        __parser.AddParsedSubObject(__ctrl23)
+
+        Dim __ctrl24 As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl24 = Me.__BuildControlStrengthPolicyPanel
+
+        __parser.AddParsedSubObject(__ctrl24)
+
+        Dim __ctrl25 As Global.System.Web.UI.LiteralControl
+        __ctrl25 = Me.__BuildControl__control55
+
+        __parser.AddParsedSubObject(__ctrl25)
+
+        Dim __ctrl26 As Global.System.Web.UI.WebControls.Label
+        __ctrl26 = Me.__BuildControlLabel6
+
+        __parser.AddParsedSubObject(__ctrl26)
+
+        Dim __ctrl27 As Global.System.Web.UI.LiteralControl
+        __ctrl27 = Me.__BuildControl__control56
+
+        __parser.AddParsedSubObject(__ctrl27)
+
+        Dim __ctrl28 As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl28 = Me.__BuildControlPasswordGeneratorPanel
+
+        __parser.AddParsedSubObject(__ctrl28)
+
+        Dim __ctrl29 As Global.System.Web.UI.LiteralControl
+        __ctrl29 = Me.__BuildControl__control61
+
+        __parser.AddParsedSubObject(__ctrl29)
+
+        Dim __ctrl30 As Global.System.Web.UI.WebControls.Label
+        __ctrl30 = Me.__BuildControlLabel7
+
+        __parser.AddParsedSubObject(__ctrl30)
+
+        Dim __ctrl31 As Global.System.Web.UI.LiteralControl
+        __ctrl31 = Me.__BuildControl__control62
+
+        __parser.AddParsedSubObject(__ctrl31)
+
+        Dim __ctrl32 As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl32 = Me.__BuildControlCodePagePanel
+
+        __parser.AddParsedSubObject(__ctrl32)
+
+        Dim __ctrl33 As Global.System.Web.UI.LiteralControl
+        __ctrl33 = Me.__BuildControl__control211
+
+        __parser.AddParsedSubObject(__ctrl33)
+
+        Dim __ctrl34 As Global.System.Web.UI.WebControls.Label
+        __ctrl34 = Me.__BuildControlLabel8
+
+        __parser.AddParsedSubObject(__ctrl34)
+
+        Dim __ctrl35 As Global.System.Web.UI.LiteralControl
+        __ctrl35 = Me.__BuildControl__control212
+
+        __parser.AddParsedSubObject(__ctrl35)
+
+        Dim __ctrl36 As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl36 = Me.__BuildControlRadAjaxPanel1
+
+        __parser.AddParsedSubObject(__ctrl36)
+
+        Dim __ctrl37 As Global.System.Web.UI.LiteralControl
+        __ctrl37 = Me.__BuildControl__control235
+
+        __parser.AddParsedSubObject(__ctrl37)
+
+        Dim __ctrl38 As Global.System.Web.UI.WebControls.Image
+        __ctrl38 = Me.__BuildControlImage13
+
+        __parser.AddParsedSubObject(__ctrl38)
+
+        Dim __ctrl39 As Global.System.Web.UI.LiteralControl
+        __ctrl39 = Me.__BuildControl__control236
+
+        __parser.AddParsedSubObject(__ctrl39)
+
+        Dim __ctrl40 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        __ctrl40 = Me.__BuildControlMarkAsPrivateDiv
+
+        __parser.AddParsedSubObject(__ctrl40)
+
+        Dim __ctrl41 As Global.System.Web.UI.LiteralControl
+        __ctrl41 = Me.__BuildControl__control240
+
+        __parser.AddParsedSubObject(__ctrl41)
+
+        Dim __ctrl42 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl42 = Me.__BuildControlPasswordResetEnabled
+
+        __parser.AddParsedSubObject(__ctrl42)
+
+        Dim __ctrl43 As Global.System.Web.UI.LiteralControl
+        __ctrl43 = Me.__BuildControl__control241
+
+        __parser.AddParsedSubObject(__ctrl43)
+
+        Dim __ctrl44 As Global.System.Web.UI.WebControls.Image
+        __ctrl44 = Me.__BuildControlImage5
+
+        __parser.AddParsedSubObject(__ctrl44)
+
+        Dim __ctrl45 As Global.System.Web.UI.LiteralControl
+        __ctrl45 = Me.__BuildControl__control242
+
+        __parser.AddParsedSubObject(__ctrl45)
+
+        Dim __ctrl46 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl46 = Me.__BuildControlOneTimePasswords
+
+        __parser.AddParsedSubObject(__ctrl46)
+
+        Dim __ctrl47 As Global.System.Web.UI.LiteralControl
+        __ctrl47 = Me.__BuildControl__control243
+
+        __parser.AddParsedSubObject(__ctrl47)
+
+        Dim __ctrl48 As Global.System.Web.UI.WebControls.Image
+        __ctrl48 = Me.__BuildControlImage16
+
+        __parser.AddParsedSubObject(__ctrl48)
+
+        Dim __ctrl49 As Global.System.Web.UI.LiteralControl
+        __ctrl49 = Me.__BuildControl__control244
+
+        __parser.AddParsedSubObject(__ctrl49)
+
+        Dim __ctrl50 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl50 = Me.__BuildControlAllowExport
+
+        __parser.AddParsedSubObject(__ctrl50)
+
+        Dim __ctrl51 As Global.System.Web.UI.LiteralControl
+        __ctrl51 = Me.__BuildControl__control245
+
+        __parser.AddParsedSubObject(__ctrl51)
+
+        Dim __ctrl52 As Global.System.Web.UI.WebControls.Image
+        __ctrl52 = Me.__BuildControlAllowExportImage
+
+        __parser.AddParsedSubObject(__ctrl52)
+
+        Dim __ctrl53 As Global.System.Web.UI.LiteralControl
+        __ctrl53 = Me.__BuildControl__control246
+
+        __parser.AddParsedSubObject(__ctrl53)
+
+        Dim __ctrl54 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl54 = Me.__BuildControlTimeBasedAccessRequired
+
+        __parser.AddParsedSubObject(__ctrl54)
+
+        Dim __ctrl55 As Global.System.Web.UI.LiteralControl
+        __ctrl55 = Me.__BuildControl__control247
+
+        __parser.AddParsedSubObject(__ctrl55)
+
+        Dim __ctrl56 As Global.System.Web.UI.WebControls.Image
+        __ctrl56 = Me.__BuildControlImage3
+
+        __parser.AddParsedSubObject(__ctrl56)
+
+        Dim __ctrl57 As Global.System.Web.UI.LiteralControl
+        __ctrl57 = Me.__BuildControl__control248
+
+        __parser.AddParsedSubObject(__ctrl57)
+
+        Dim __ctrl58 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl58 = Me.__BuildControlMultipleApproversRequired
+
+        __parser.AddParsedSubObject(__ctrl58)
+
+        Dim __ctrl59 As Global.System.Web.UI.LiteralControl
+        __ctrl59 = Me.__BuildControl__control249
+
+        __parser.AddParsedSubObject(__ctrl59)
+
+        Dim __ctrl60 As Global.Telerik.Web.UI.RadComboBox
+        __ctrl60 = Me.__BuildControlNoApprovers
+
+        __parser.AddParsedSubObject(__ctrl60)
+
+        Dim __ctrl61 As Global.System.Web.UI.LiteralControl
+        __ctrl61 = Me.__BuildControl__control256
+
+        __parser.AddParsedSubObject(__ctrl61)
+
+        Dim __ctrl62 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl62 = Me.__BuildControlPreventPasswordReuseCheckBox
+
+        __parser.AddParsedSubObject(__ctrl62)
+
+        Dim __ctrl63 As Global.System.Web.UI.LiteralControl
+        __ctrl63 = Me.__BuildControl__control257
+
+        __parser.AddParsedSubObject(__ctrl63)
+
+        Dim __ctrl64 As Global.System.Web.UI.WebControls.TextBox
+        __ctrl64 = Me.__BuildControlPreventPasswordReuse
+
+        __parser.AddParsedSubObject(__ctrl64)
+
+        Dim __ctrl65 As Global.System.Web.UI.LiteralControl
+        __ctrl65 = Me.__BuildControl__control258
+
+        __parser.AddParsedSubObject(__ctrl65)
+
+        Dim __ctrl66 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl66 = Me.__BuildControlDisableNotifications
+
+        __parser.AddParsedSubObject(__ctrl66)
+
+        Dim __ctrl67 As Global.System.Web.UI.LiteralControl
+        __ctrl67 = Me.__BuildControl__control259
+
+        __parser.AddParsedSubObject(__ctrl67)
+
+        Dim __ctrl68 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl68 = Me.__BuildControlForcePasswordGenerator
+
+        __parser.AddParsedSubObject(__ctrl68)
+
+        Dim __ctrl69 As Global.System.Web.UI.LiteralControl
+        __ctrl69 = Me.__BuildControl__control260
+
+        __parser.AddParsedSubObject(__ctrl69)
+
+        Dim __ctrl70 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl70 = Me.__BuildControlHidePasswords
+
+        __parser.AddParsedSubObject(__ctrl70)
+
+        Dim __ctrl71 As Global.System.Web.UI.LiteralControl
+        __ctrl71 = Me.__BuildControl__control261
+
+        __parser.AddParsedSubObject(__ctrl71)
+
+        Dim __ctrl72 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl72 = Me.__BuildControlShowGuide
+
+        __parser.AddParsedSubObject(__ctrl72)
+
+        Dim __ctrl73 As Global.System.Web.UI.LiteralControl
+        __ctrl73 = Me.__BuildControl__control262
+
+        __parser.AddParsedSubObject(__ctrl73)
+
+        Dim __ctrl74 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl74 = Me.__BuildControlPreventDragDrop
+
+        __parser.AddParsedSubObject(__ctrl74)
+
+        Dim __ctrl75 As Global.System.Web.UI.LiteralControl
+        __ctrl75 = Me.__BuildControl__control263
+
+        __parser.AddParsedSubObject(__ctrl75)
+
+        Dim __ctrl76 As Global.System.Web.UI.WebControls.Image
+        __ctrl76 = Me.__BuildControlImage12
+
+        __parser.AddParsedSubObject(__ctrl76)
+
+        Dim __ctrl77 As Global.System.Web.UI.LiteralControl
+        __ctrl77 = Me.__BuildControl__control264
+
+        __parser.AddParsedSubObject(__ctrl77)
+
+        Dim __ctrl78 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl78 = Me.__BuildControlPreventBadPasswordUse
+
+        __parser.AddParsedSubObject(__ctrl78)
+
+        Dim __ctrl79 As Global.System.Web.UI.LiteralControl
+        __ctrl79 = Me.__BuildControl__control265
+
+        __parser.AddParsedSubObject(__ctrl79)
+
+        Dim __ctrl80 As Global.System.Web.UI.WebControls.Image
+        __ctrl80 = Me.__BuildControlImage11
+
+        __parser.AddParsedSubObject(__ctrl80)
+
+        Dim __ctrl81 As Global.System.Web.UI.LiteralControl
+        __ctrl81 = Me.__BuildControl__control266
+
+        __parser.AddParsedSubObject(__ctrl81)
+
+        Dim __ctrl82 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl82 = Me.__BuildControlProvideAccessReason
+
+        __parser.AddParsedSubObject(__ctrl82)
+
+        Dim __ctrl83 As Global.System.Web.UI.LiteralControl
+        __ctrl83 = Me.__BuildControl__control267
+
+        __parser.AddParsedSubObject(__ctrl83)
+
+        Dim __ctrl84 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl84 = Me.__BuildControlPreventExpiryDateModification
+
+        __parser.AddParsedSubObject(__ctrl84)
+
+        Dim __ctrl85 As Global.System.Web.UI.LiteralControl
+        __ctrl85 = Me.__BuildControl__control268
+
+        __parser.AddParsedSubObject(__ctrl85)
+
+        Dim __ctrl86 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl86 = Me.__BuildControlSetExpiryDateOption
+
+        __parser.AddParsedSubObject(__ctrl86)
+
+        Dim __ctrl87 As Global.System.Web.UI.LiteralControl
+        __ctrl87 = Me.__BuildControl__control269
+
+        __parser.AddParsedSubObject(__ctrl87)
+
+        Dim __ctrl88 As Global.System.Web.UI.WebControls.TextBox
+        __ctrl88 = Me.__BuildControlSetExpiryDate
+
+        __parser.AddParsedSubObject(__ctrl88)
+
+        Dim __ctrl89 As Global.System.Web.UI.LiteralControl
+        __ctrl89 = Me.__BuildControl__control270
+
+        __parser.AddParsedSubObject(__ctrl89)
+
+        Dim __ctrl90 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl90 = Me.__BuildControlExpiryDateResetOption
+
+        __parser.AddParsedSubObject(__ctrl90)
+
+        Dim __ctrl91 As Global.System.Web.UI.LiteralControl
+        __ctrl91 = Me.__BuildControl__control271
+
+        __parser.AddParsedSubObject(__ctrl91)
+
+        Dim __ctrl92 As Global.System.Web.UI.WebControls.TextBox
+        __ctrl92 = Me.__BuildControlResetExpiryDate
+
+        __parser.AddParsedSubObject(__ctrl92)
+
+        Dim __ctrl93 As Global.System.Web.UI.LiteralControl
+        __ctrl93 = Me.__BuildControl__control272
+
+        __parser.AddParsedSubObject(__ctrl93)
+
+        Dim __ctrl94 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl94 = Me.__BuildControlAuthenticationPerSession
+
+        __parser.AddParsedSubObject(__ctrl94)
+
+        Dim __ctrl95 As Global.System.Web.UI.LiteralControl
+        __ctrl95 = Me.__BuildControl__control273
+
+        __parser.AddParsedSubObject(__ctrl95)
+
+        Dim __ctrl96 As Global.System.Web.UI.WebControls.Image
+        __ctrl96 = Me.__BuildControlImage9
+
+        __parser.AddParsedSubObject(__ctrl96)
+
+        Dim __ctrl97 As Global.System.Web.UI.LiteralControl
+        __ctrl97 = Me.__BuildControl__control274
+
+        __parser.AddParsedSubObject(__ctrl97)
+
+        Dim __ctrl98 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl98 = Me.__BuildControlShowActiveDirectoryActions
+
+        __parser.AddParsedSubObject(__ctrl98)
+
+        Dim __ctrl99 As Global.System.Web.UI.LiteralControl
+        __ctrl99 = Me.__BuildControl__control275
+
+        __parser.AddParsedSubObject(__ctrl99)
+
+        Dim __ctrl100 As Global.System.Web.UI.WebControls.Image
+        __ctrl100 = Me.__BuildControlImage10
+
+        __parser.AddParsedSubObject(__ctrl100)
+
+        Dim __ctrl101 As Global.System.Web.UI.LiteralControl
+        __ctrl101 = Me.__BuildControl__control276
+
+        __parser.AddParsedSubObject(__ctrl101)
+
+        Dim __ctrl102 As Global.Telerik.Web.UI.RadComboBox
+        __ctrl102 = Me.__BuildControlCopyTemplate
+
+        __parser.AddParsedSubObject(__ctrl102)
+
+        Dim __ctrl103 As Global.System.Web.UI.LiteralControl
+        __ctrl103 = Me.__BuildControl__control279
+
+        __parser.AddParsedSubObject(__ctrl103)
+
+        Dim __ctrl104 As Global.Telerik.Web.UI.RadComboBox
+        __ctrl104 = Me.__BuildControlCopyPasswordList
+
+        __parser.AddParsedSubObject(__ctrl104)
+
+        Dim __ctrl105 As Global.System.Web.UI.LiteralControl
+        __ctrl105 = Me.__BuildControl__control282
+
+        __parser.AddParsedSubObject(__ctrl105)
+
+        Dim __ctrl106 As Global.System.Web.UI.WebControls.CheckBox
+        __ctrl106 = Me.__BuildControlLinkToTemplate
+
+        __parser.AddParsedSubObject(__ctrl106)
+
+        Dim __ctrl107 As Global.System.Web.UI.LiteralControl
+        __ctrl107 = Me.__BuildControl__control283
+
+        __parser.AddParsedSubObject(__ctrl107)
+
+        Dim __ctrl108 As Global.System.Web.UI.WebControls.Image
+        __ctrl108 = Me.__BuildControlImage15
+
+        __parser.AddParsedSubObject(__ctrl108)
+
+        Dim __ctrl109 As Global.System.Web.UI.LiteralControl
+        __ctrl109 = Me.__BuildControl__control284
+
+        __parser.AddParsedSubObject(__ctrl109)
+
+        Dim __ctrl110 As Global.Telerik.Web.UI.RadComboBox
+        __ctrl110 = Me.__BuildControlCopyPermissionsTemplate
+
+        __parser.AddParsedSubObject(__ctrl110)
+
+        Dim __ctrl111 As Global.System.Web.UI.LiteralControl
+        __ctrl111 = Me.__BuildControl__control287
+
+        __parser.AddParsedSubObject(__ctrl111)
+
+        Dim __ctrl112 As Global.Telerik.Web.UI.RadComboBox
+        __ctrl112 = Me.__BuildControlCopyPermissionsPasswordList
+
+        __parser.AddParsedSubObject(__ctrl112)
+
+        Dim __ctrl113 As Global.System.Web.UI.LiteralControl
+        __ctrl113 = Me.__BuildControl__control290
+
+        __parser.AddParsedSubObject(__ctrl113)
+
+        Dim __ctrl114 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        __ctrl114 = Me.__BuildControlPropPermissionsDiv2
+
+        __parser.AddParsedSubObject(__ctrl114)
+
+        Dim __ctrl115 As Global.System.Web.UI.LiteralControl
+        __ctrl115 = Me.__BuildControl__control293
+
+        __parser.AddParsedSubObject(__ctrl115)
+
+        Dim __ctrl116 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        __ctrl116 = Me.__BuildControlDiv1
+
+        __parser.AddParsedSubObject(__ctrl116)
+
+        Dim __ctrl117 As Global.System.Web.UI.LiteralControl
+        __ctrl117 = Me.__BuildControl__control387
+
+        __parser.AddParsedSubObject(__ctrl117)
+
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 39118, 65253, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control388 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control388() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                        <!-- End of Password List Details Tab -->" & vbCrLf & vbCrLf & _
+                "                        <!-- Beginning of Customize Fields Tab -->" & vbCrLf & _
+                "                            ")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 104371, 169, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control389 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control389() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+                "                            <div style=""padding: 10px;"">" & vbCrLf & _
+                "                                Below you can specify which fields are available, which ones are required fields, and select one or more Generic Fields and configure <br />their options accordingly.<br />" & vbCrLf & _
+                "                            </div>" & vbCrLf & vbCrLf & _
+                "                            <div class=""title"" style=""padding-left: 10px;"">Standard Fields</div>" & vbCrLf & _
+                "                            <div style=""padding-left: 10px; padding-right: 10px;"">" & vbCrLf & _
+                "                            <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"" style=""padding-left: 10px; padding-right: 10px;"">" & vbCrLf & _
+                "                                <tr>" & vbCrLf & _
+                "                                    <td style=""width: 300px;"">Field Name</td>" & vbCrLf & _
+                "                                    <td style=""width: 70px; text-align: center;"">Required</td>" & vbCrLf & _
+                "                                    <td style=""width: 95px; text-align: center;"">Hide Column&nbsp;")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 104601, 931, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlHintImage control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlHintImage() As Global.System.Web.UI.WebControls.Image
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+
+        Me.HintImage = New Global.System.Web.UI.WebControls.Image
+        __ctrl = Me.HintImage
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "HintImage"
+
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("src", "/images/black-information-16.png")
+
+        __ctrl.ToolTip = "If selected, the column will not be visible in the grid to all users on the Password List page."
+
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 13px; height: 13px; border-style: none; margin-bottom: -2px;")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105532, 264, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control390 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control390() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td>")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105796, 124, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Enabled = False
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105920, 89, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control391 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control391() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Title</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106009, 86, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleRequiredCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        __ctrl.Enabled = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106095, 97, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control392 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control392() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106192, 75, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleHideColumnCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleHideColumnCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleHideColumnCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleHideColumnCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = False
+        __ctrl.Enabled = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106267, 100, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control393 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control393() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td class=""alternateRow"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106367, 145, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106512, 75, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control394 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control394() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;User Name</td>" & vbCrLf & "                                    <td class=""alternateRow"" style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106587, 111, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameRequiredCheckBox"
+        __ctrl.Text = ""
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106698, 69, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control395 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control395() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td class=""alternateRow"" style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106767, 96, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameHideColumnCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameHideColumnCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameHideColumnCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameHideColumnCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106863, 87, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control396 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control396() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td>")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106950, 124, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlDescriptionCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlDescriptionCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.DescriptionCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.DescriptionCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DescriptionCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107074, 78, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control397 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control397() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Description</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107152, 92, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlDescriptionRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlDescriptionRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.DescriptionRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.DescriptionRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DescriptionRequiredCheckBox"
+        __ctrl.Text = ""
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107244, 72, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control398 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control398() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107316, 75, True)
+        Return __ctrl
+
+    End Function
+
+End Class
+End Namespace

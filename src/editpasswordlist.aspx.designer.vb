@@ -1,0 +1,148 @@
+Namespace ASP
+    <Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
+    Partial Public Class passwords_shared_editpasswordlist_aspx
+        Inherits Global.passwords_shared_editpasswordlist
+
+        Private Shared __initialized As Boolean
+
+        Private Shared __stringResource As Object
+
+        Private Shared __fileDependencies As Object
+
+        Private Shared __PageInspector_SetTraceDataMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("SetTraceData")
+
+        Private Shared __PageInspector_BeginRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("BeginRenderTracing")
+
+        Private Shared __PageInspector_EndRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("EndRenderTracing")
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Public Sub New()
+            MyBase.New()
+            Me.AppRelativeVirtualPath = "~/passwords/shared/editpasswordlist.aspx"
+            If Not __initialized Then
+                __stringResource = Me.ReadStringResource()
+                Dim dependencies(1) As String
+                dependencies(0) = "~/passwords/shared/editpasswordlist.aspx"
+                dependencies(1) = "~/passwords/shared/editpasswordlist.aspx.vb"
+                __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                __initialized = True
+            End If
+            Me.Server.ScriptTimeout = 30000000
+        End Sub
+
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control2() As Global.System.Web.UI.LiteralControl
+            Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html>" & vbCrLf & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf)
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 246, 68, True})
+            Return ctrl
+        End Function
+
+        Private Shared Function __PageInspector_LoadHelper(ByVal helperName As String) As Global.System.Reflection.MethodInfo
+            Dim helperType As Global.System.Type = Global.System.Type.GetType("Microsoft.WebTools.BrowserLink.Runtime.WebForms.TraceHelpers, Microsoft.WebTools.BrowserLink.Tracing, Version=16.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", False, False)
+            If helperType IsNot Nothing Then
+                Return helperType.GetMethod(helperName)
+            Else
+                Return Nothing
+            End If
+        End Function
+
+        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+            If __PageInspector_SetTraceDataMethod IsNot Nothing Then
+                __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
+            End If
+        End Sub
+
+        Private Sub __PageInspector_BeginRenderTracing(ByVal parameters As Object())
+            If __PageInspector_BeginRenderTracingMethod IsNot Nothing Then
+                __PageInspector_BeginRenderTracingMethod.Invoke(Nothing, parameters)
+            End If
+        End Sub
+
+        Private Sub __PageInspector_EndRenderTracing(ByVal parameters As Object())
+            If __PageInspector_EndRenderTracingMethod IsNot Nothing Then
+                __PageInspector_EndRenderTracingMethod.Invoke(Nothing, parameters)
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control3() As Global.System.Web.UI.HtmlControls.HtmlLink
+            Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlLink = New Global.System.Web.UI.HtmlControls.HtmlLink()
+            ctrl.Href = "~/App_Themes/stylesheet-8000.css"
+            CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("rel", "stylesheet")
+            CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text/css")
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 350, 81, False})
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control4() As Global.System.Web.UI.LiteralControl
+            Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/jquery-1.12.4.min.js""></script>" & vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/cs_library-8537.min.js""></script>" & vbCrLf & "    ")
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 431, 172, True})
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control5() As Global.System.Web.UI.HtmlControls.HtmlTitle
+            Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTitle = New Global.System.Web.UI.HtmlControls.HtmlTitle()
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 603, 15, False})
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControllitHead() As Global.System.Web.UI.WebControls.Literal
+            Dim ctrl As Global.System.Web.UI.WebControls.Literal = New Global.System.Web.UI.WebControls.Literal()
+            Me.litHead = ctrl
+            ctrl.ID = "litHead"
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 620, 43, False})
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control6() As Global.System.Web.UI.LiteralControl
+            Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl( _
+                vbCrLf & "<style type=""text/css"">" & vbCrLf & _
+                " table.mystyle" & vbCrLf & _
+                "{" & vbCrLf & _
+                "    border-width: 0 0 1px 1px;" & vbCrLf & _
+                "    border-spacing: 0;" & vbCrLf & _
+                "    border-collapse: collapse;" & vbCrLf & _
+                "    border-style: solid;" & vbCrLf & _
+                "    border-color: #ebebeb;" & vbCrLf & _
+                "}" & vbCrLf & _
+                vbCrLf & _
+                ".mystyle td, .mystyle th" & vbCrLf & _
+                "{" & vbCrLf & _
+                "    margin: 0;" & vbCrLf & _
+                "    padding: 4px;" & vbCrLf & _
+                "    border-width: 1px 1px 0 0;" & vbCrLf & _
+                "    border-style: solid;" & vbCrLf & _
+                "    vertical-align: top;" & vbCrLf & _
+                "    border-color: #ebebeb;" & vbCrLf & _
+                "}" & vbCrLf & _
+                vbCrLf & _
+                "    .alternateRow {" & vbCrLf & _
+                "        background-color: #ebebeb;" & vbCrLf & _
+                "    }" & vbCrLf & _
+                "</style>" & vbCrLf & _
+                vbCrLf)
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 663, 450, True})
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRadCodeBlock1() As Global.Telerik.Web.UI.RadCodeBlock
+            Dim ctrl As Global.Telerik.Web.UI.RadCodeBlock = New Global.Telerik.Web.UI.RadCodeBlock()
+            Me.RadCodeBlock1 = ctrl
+            ctrl.ID = "RadCodeBlock1"
+            ctrl.SetRenderMethodDelegate(New Global.System.Web.UI.RenderMethod(AddressOf Me.__RenderRadCodeBlock1))
+            Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 1113, 34026, False})
+            Return ctrl
+        End Function
+    End Class
+End Namespace
