@@ -927,5 +927,1066 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
 
     End Function
 
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control33() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf & "<div style=""padding: 10px;"">" & vbCrLf & "<table cellpadding=""4"" cellspacing=""0"">" & vbCrLf & "<tr><td style=""width: 200px;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage14() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image14 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image14"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "The site that this Password List belongs to"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control34() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel12() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label12 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label12"
+        ctrl.Text = "Site Location:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control35() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSitesImage() As Global.System.Web.UI.WebControls.ImageButton
+        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton = New Global.System.Web.UI.WebControls.ImageButton()
+        Me.SitesImage = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SitesImage"
+        ctrl.ImageUrl = "~/images/sites-16.png"
+        ctrl.ToolTip = "Site Location"
+        ctrl.CausesValidation = False
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control36() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSiteLocation() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.SiteLocation = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SiteLocation"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control37() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel1() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label1 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label1"
+        ctrl.Text = "Password List Name:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control38() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordList() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.PasswordList = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordList"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(400, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control39() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel3() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label3 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label3"
+        ctrl.Text = "Description:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control40() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlDescription() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.Description = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Description"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(400, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control41() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel4() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label4 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label4"
+        ctrl.Text = "Tree Image:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control42() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlNodeImagePanel() As Global.Telerik.Web.UI.RadAjaxPanel
+        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.NodeImagePanel = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "NodeImagePanel"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control43())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control49() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel5() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label5 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label5"
+        ctrl.Text = "Password Strength Policy:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control50() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlStrengthPolicyPanel() As Global.Telerik.Web.UI.RadAjaxPanel
+        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.StrengthPolicyPanel = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "StrengthPolicyPanel"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control51())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control55() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel6() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label6 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label6"
+        ctrl.Text = "Password Generator:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control56() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordGeneratorPanel() As Global.Telerik.Web.UI.RadAjaxPanel
+        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.PasswordGeneratorPanel = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordGeneratorPanel"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control57())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control61() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel7() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label7 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label7"
+        ctrl.Text = "Code Page:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control62() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCodePagePanel() As Global.Telerik.Web.UI.RadAjaxPanel
+        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.CodePagePanel = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "CodePagePanel"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control63())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control211() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLabel8() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.Label8 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Label8"
+        ctrl.Text = "Password List Type:"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control212() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadAjaxPanel1() As Global.Telerik.Web.UI.RadAjaxPanel
+        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.RadAjaxPanel1 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadAjaxPanel1"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control213())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control235() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "</table>" & vbCrLf & "<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage13() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image13 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image13"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Only a private Password List can be marked as private"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control236() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlMarkAsPrivateDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.MarkAsPrivateDiv = ctrl
+        ctrl.ID = "MarkAsPrivateDiv"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control237())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control240() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordResetEnabled() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordResetEnabled = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordResetEnabled"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control241() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Enable Password Resets for this Password List ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage5() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image5 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image5"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Lets passwords be reset on the systems that use them"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control242() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlOneTimePasswords() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.OneTimePasswords = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "OneTimePasswords"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control243() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Enable One-Time Passwords ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage16() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image16 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image16"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "A password is changed after each use"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control244() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAllowExport() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.AllowExport = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AllowExport"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control245() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Allow Passwords to be exported ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAllowExportImage() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.AllowExportImage = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AllowExportImage"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Users may export this Password List"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control246() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlTimeBasedAccessRequired() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.TimeBasedAccessRequired = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "TimeBasedAccessRequired"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control247() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Time-based access required ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage3() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image3 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image3"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Access to passwords is given for a set time"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control248() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlMultipleApproversRequired() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.MultipleApproversRequired = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "MultipleApproversRequired"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control249() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Multiple approvers required, number of approvers: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlNoApprovers() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.NoApprovers = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "NoApprovers"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(60, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control250(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control250(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
+        __ctrl.Add(Me.__BuildControl__control251())
+        __ctrl.Add(Me.__BuildControl__control252())
+        __ctrl.Add(Me.__BuildControl__control253())
+        __ctrl.Add(Me.__BuildControl__control254())
+        __ctrl.Add(Me.__BuildControl__control255())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control251() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "2"
+        ctrl.Value = "2"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control252() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "3"
+        ctrl.Value = "3"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control253() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "4"
+        ctrl.Value = "4"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control254() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "5"
+        ctrl.Value = "5"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control255() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "6"
+        ctrl.Value = "6"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control256() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPreventPasswordReuseCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PreventPasswordReuseCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PreventPasswordReuseCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control257() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Prevent reuse of the last ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPreventPasswordReuse() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.PreventPasswordReuse = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PreventPasswordReuse"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(40, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control258() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" passwords<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlDisableNotifications() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.DisableNotifications = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "DisableNotifications"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control259() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Disable email notifications<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlForcePasswordGenerator() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ForcePasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ForcePasswordGenerator"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control260() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Force use of the Password Generator<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlHidePasswords() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.HidePasswords = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "HidePasswords"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control261() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Hide passwords by default<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlShowGuide() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ShowGuide = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ShowGuide"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control262() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Show the Guide when the Password List is opened<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPreventDragDrop() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PreventDragDrop = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PreventDragDrop"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control263() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Prevent drag and drop of this Password List ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage12() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image12 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image12"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "The Password List cannot be moved in the tree"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control264() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPreventBadPasswordUse() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PreventBadPasswordUse = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PreventBadPasswordUse"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control265() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Prevent the use of bad passwords ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage11() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image11 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image11"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Passwords on the bad password list are refused"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control266() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlProvideAccessReason() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ProvideAccessReason = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ProvideAccessReason"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control267() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Users must give a reason to see a password<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPreventExpiryDateModification() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PreventExpiryDateModification = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PreventExpiryDateModification"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control268() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Prevent users from changing expiry dates<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSetExpiryDateOption() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.SetExpiryDateOption = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SetExpiryDateOption"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control269() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Set the expiry date of new passwords to this many days from now: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSetExpiryDate() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SetExpiryDate = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SetExpiryDate"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(40, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control270() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlExpiryDateResetOption() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ExpiryDateResetOption = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ExpiryDateResetOption"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control271() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" When a password changes, reset its expiry date to this many days from now: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlResetExpiryDate() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.ResetExpiryDate = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ResetExpiryDate"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(40, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control272() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAuthenticationPerSession() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.AuthenticationPerSession = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AuthenticationPerSession"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control273() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Authenticate once per session ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage9() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image9 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image9"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Asks for authentication once per session, not each time"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control274() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlShowActiveDirectoryActions() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ShowActiveDirectoryActions = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ShowActiveDirectoryActions"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control275() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Show Active Directory actions ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage10() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image10 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image10"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Shows actions for Active Directory accounts"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control276() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "<fieldset><legend>Copy Settings</legend>Copy the settings of a Template: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCopyTemplate() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.CopyTemplate = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "CopyTemplate"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control277(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control277(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
+        __ctrl.Add(Me.__BuildControl__control278())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control278() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "(none)"
+        ctrl.Value = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control279() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" or of a Password List: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCopyPasswordList() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.CopyPasswordList = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "CopyPasswordList"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control280(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control280(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
+        __ctrl.Add(Me.__BuildControl__control281())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control281() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "(none)"
+        ctrl.Value = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control282() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<br />")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlLinkToTemplate() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.LinkToTemplate = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "LinkToTemplate"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control283() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" Link this Password List to the Template ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage15() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image15 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image15"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "Later changes to the Template are applied to this Password List"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control284() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</fieldset><br />" & vbCrLf & "<fieldset><legend>Copy Permissions</legend>Copy the permissions of a Template: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCopyPermissionsTemplate() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.CopyPermissionsTemplate = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "CopyPermissionsTemplate"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control285(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control285(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
+        __ctrl.Add(Me.__BuildControl__control286())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control286() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "(none)"
+        ctrl.Value = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control287() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" or of a Password List: ")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlCopyPermissionsPasswordList() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.CopyPermissionsPasswordList = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "CopyPermissionsPasswordList"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control288(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control288(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
+        __ctrl.Add(Me.__BuildControl__control289())
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control289() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "(none)"
+        ctrl.Value = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control290() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPropPermissionsDiv2() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PropPermissionsDiv2 = ctrl
+        ctrl.ID = "PropPermissionsDiv2"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control291())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control293() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</fieldset>" & vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlDiv1() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.Div1 = ctrl
+        ctrl.ID = "Div1"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control294())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control387() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf & "</div>" & vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control43() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Default Password List image")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control51() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Default Password Strength Policy")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control57() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Default Password Generator")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control63() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Default (UTF-8)")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control213() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Shared Password List")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control237() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Shared Password Lists are not marked as private.")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control291() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Copied permissions replace the permissions of this Password List when you click Save.")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control294() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("Copied settings replace the settings above when you click Save.")
+    End Function
+
 End Class
 End Namespace

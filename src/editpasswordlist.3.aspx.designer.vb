@@ -625,5 +625,55 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
 
     End Function
 
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control705() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Text Field"
+        ctrl.Value = "1"
+        ctrl.ToolTip = "A single line text field"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control706() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Password"
+        ctrl.Value = "2"
+        ctrl.ToolTip = "A password field, with its own strength policy and generator"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control707() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Select List"
+        ctrl.Value = "3"
+        ctrl.ToolTip = "A list of values to choose one from"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control708() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Radio Buttons"
+        ctrl.Value = "4"
+        ctrl.ToolTip = "A set of values shown as radio buttons"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control709() As Global.Telerik.Web.UI.RadComboBoxItem
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Text Area"
+        ctrl.Value = "5"
+        ctrl.ToolTip = "A text field of several lines"
+        Return ctrl
+    End Function
+
 End Class
 End Namespace

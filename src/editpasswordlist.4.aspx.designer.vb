@@ -1322,5 +1322,2340 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         __BuildControlCustomizeFieldsPage = ctrl
     End Function
 
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlDescriptionHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.DescriptionHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "DescriptionHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control399() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td class=""alternateRow"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAccountTypeCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.AccountTypeCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AccountTypeCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control400() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;Account Type</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAccountTypeRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.AccountTypeRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AccountTypeRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control401() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAccountTypeHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.AccountTypeHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "AccountTypeHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control402() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlURLCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.URLCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "URLCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control403() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;URL</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlURLRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.URLRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "URLRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control404() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlURLHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.URLHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "URLHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control405() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td class=""alternateRow"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control406() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;Password</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control407() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control408() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordStrengthCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordStrengthCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordStrengthCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control409() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;Password Strength</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordStrengthRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordStrengthRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordStrengthRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control410() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordStrengthHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.PasswordStrengthHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "PasswordStrengthHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control411() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td class=""alternateRow"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlExpiryDateCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ExpiryDateCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ExpiryDateCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control412() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;Expiry Date</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlExpiryDateRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ExpiryDateRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ExpiryDateRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control413() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td class=""alternateRow"" style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlExpiryDateHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.ExpiryDateHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ExpiryDateHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control414() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "<tr>" & vbCrLf & "<td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlNotesCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.NotesCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "NotesCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control415() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("&nbsp;Notes</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlNotesRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.NotesRequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "NotesRequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control416() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "<td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlNotesHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.NotesHideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "NotesHideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control417() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "</tr>" & vbCrLf & "</table>" & vbCrLf & "</div>" & vbCrLf & "<br />" & vbCrLf & "<div class=""title"" style=""padding-left: 10px;"">Generic Fields</div>" & vbCrLf & "<div style=""padding-left: 10px; padding-right: 10px;"">" & vbCrLf & "<table cellpadding=""0"" cellspacing=""0""><tr><td style=""vertical-align: top;"">" & vbCrLf & "<table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "<tr><td>Enabled</td><td>Field</td><td>Field Name</td><td style=""text-align: center;"">Required</td><td style=""text-align: center;"">Encrypt</td><td style=""text-align: center;"">Hide Column&nbsp;")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlImage17() As Global.System.Web.UI.WebControls.Image
+        Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
+        Me.Image17 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Image17"
+        ctrl.ImageUrl = "~/images/black-information-16.png"
+        ctrl.ToolTip = "If selected, the column will not be visible in the grid to all users on the Password List page."
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control418() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>Field Type</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField1CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control419() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField1Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1Label"
+        ctrl.Text = "Generic Field 1"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control420() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField1Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control421() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField1RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control422() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField1EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control423() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField1HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField1HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField1HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control424() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField1FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField1FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField1FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField1Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control433() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField1Settings = ctrl
+        ctrl.ID = "PasswordField1Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField1PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField1PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField1PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField1PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField1PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField1PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField1PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField1PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control443() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField1Settings = ctrl
+        ctrl.ID = "SelectField1Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField1Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField1Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField1Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField1Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control446() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField1Settings = ctrl
+        ctrl.ID = "RadioField1Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField1Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField1Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField1Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField1Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control449() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField2CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control450() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField2Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2Label"
+        ctrl.Text = "Generic Field 2"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control451() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField2Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control452() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField2RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control453() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField2EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control454() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField2HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField2HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField2HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control455() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField2FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField2FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField2FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField2Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control464() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField2Settings = ctrl
+        ctrl.ID = "PasswordField2Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField2PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField2PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField2PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField2PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField2PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField2PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField2PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField2PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control474() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField2Settings = ctrl
+        ctrl.ID = "SelectField2Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField2Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField2Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField2Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField2Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control477() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField2Settings = ctrl
+        ctrl.ID = "RadioField2Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField2Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField2Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField2Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField2Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control480() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField3CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control481() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField3Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3Label"
+        ctrl.Text = "Generic Field 3"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control482() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField3Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control483() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField3RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control484() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField3EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control485() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField3HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField3HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField3HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control486() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField3FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField3FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField3FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField3Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control495() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField3Settings = ctrl
+        ctrl.ID = "PasswordField3Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField3PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField3PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField3PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField3PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField3PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField3PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField3PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField3PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control505() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField3Settings = ctrl
+        ctrl.ID = "SelectField3Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField3Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField3Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField3Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField3Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control508() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField3Settings = ctrl
+        ctrl.ID = "RadioField3Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField3Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField3Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField3Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField3Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control511() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField4CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control512() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField4Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4Label"
+        ctrl.Text = "Generic Field 4"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control513() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField4Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control514() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField4RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control515() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField4EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control516() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField4HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField4HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField4HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control517() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField4FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField4FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField4FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField4Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control526() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField4Settings = ctrl
+        ctrl.ID = "PasswordField4Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField4PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField4PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField4PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField4PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField4PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField4PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField4PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField4PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control536() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField4Settings = ctrl
+        ctrl.ID = "SelectField4Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField4Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField4Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField4Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField4Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control539() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField4Settings = ctrl
+        ctrl.ID = "RadioField4Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField4Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField4Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField4Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField4Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control542() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField5CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control543() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField5Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5Label"
+        ctrl.Text = "Generic Field 5"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control544() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField5Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control545() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField5RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control546() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField5EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control547() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField5HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField5HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField5HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control548() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField5FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField5FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField5FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField5Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control557() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField5Settings = ctrl
+        ctrl.ID = "PasswordField5Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField5PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField5PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField5PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField5PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField5PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField5PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField5PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField5PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control567() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField5Settings = ctrl
+        ctrl.ID = "SelectField5Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField5Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField5Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField5Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField5Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control570() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField5Settings = ctrl
+        ctrl.ID = "RadioField5Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField5Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField5Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField5Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField5Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control573() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField6CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control574() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField6Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6Label"
+        ctrl.Text = "Generic Field 6"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control575() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField6Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control576() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField6RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control577() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField6EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control578() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField6HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField6HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField6HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control579() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField6FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField6FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField6FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField6Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control588() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField6Settings = ctrl
+        ctrl.ID = "PasswordField6Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField6PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField6PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField6PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField6PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField6PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField6PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField6PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField6PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control598() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField6Settings = ctrl
+        ctrl.ID = "SelectField6Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField6Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField6Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField6Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField6Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control601() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField6Settings = ctrl
+        ctrl.ID = "RadioField6Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField6Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField6Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField6Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField6Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control604() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField7CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control605() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField7Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7Label"
+        ctrl.Text = "Generic Field 7"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control606() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField7Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control607() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField7RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control608() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField7EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control609() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField7HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField7HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField7HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control610() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField7FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField7FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField7FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField7Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control619() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField7Settings = ctrl
+        ctrl.ID = "PasswordField7Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField7PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField7PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField7PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField7PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField7PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField7PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField7PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField7PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control629() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField7Settings = ctrl
+        ctrl.ID = "SelectField7Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField7Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField7Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField7Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField7Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control632() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField7Settings = ctrl
+        ctrl.ID = "RadioField7Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField7Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField7Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField7Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField7Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control635() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField8CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control636() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField8Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8Label"
+        ctrl.Text = "Generic Field 8"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control637() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField8Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control638() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField8RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control639() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField8EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control640() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField8HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField8HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField8HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control641() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField8FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField8FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField8FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField8Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control650() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField8Settings = ctrl
+        ctrl.ID = "PasswordField8Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField8PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField8PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField8PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField8PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField8PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField8PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField8PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField8PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control660() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField8Settings = ctrl
+        ctrl.ID = "SelectField8Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField8Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField8Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField8Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField8Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control663() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField8Settings = ctrl
+        ctrl.ID = "RadioField8Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField8Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField8Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField8Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField8Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control666() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField9CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control667() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField9Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9Label"
+        ctrl.Text = "Generic Field 9"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control668() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField9Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control669() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField9RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control670() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField9EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control671() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField9HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField9HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField9HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control672() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField9FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField9FieldType = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField9FieldType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.OnClientSelectedIndexChanging = "confirmFieldTypeChange"
+        ctrl.OnClientSelectedIndexChanged = "showField9Settings"
+        Me.__BuildControl__control704(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control681() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.PasswordField9Settings = ctrl
+        ctrl.ID = "PasswordField9Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control713())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField9PasswordStrengthPolicy())
+        __parser.AddParsedSubObject(Me.__BuildControl__control717())
+        __parser.AddParsedSubObject(Me.__BuildControlGenField9PasswordGenerator())
+        __parser.AddParsedSubObject(Me.__BuildControl__control721())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField9PasswordStrengthPolicy() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField9PasswordStrengthPolicy = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField9PasswordStrengthPolicy"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px; display: none;")
+        Me.__BuildControl__control714(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenField9PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
+        Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GenField9PasswordGenerator = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenField9PasswordGenerator"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(320, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Me.__BuildControl__control718(ctrl.Items)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control691() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.SelectField9Settings = ctrl
+        ctrl.ID = "SelectField9Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control723())
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField9Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control724())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSelectField9Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.SelectField9Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "SelectField9Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control694() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(vbCrLf)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.RadioField9Settings = ctrl
+        ctrl.ID = "RadioField9Settings"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        Dim __parser As Global.System.Web.UI.IParserAccessor = ctrl
+        __parser.AddParsedSubObject(Me.__BuildControl__control726())
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField9Values())
+        __parser.AddParsedSubObject(Me.__BuildControl__control727())
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadioField9Values() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.RadioField9Values = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "RadioField9Values"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(316, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control697() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr>" & vbCrLf & "<tr><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField10CheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10CheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control698() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
+        Me.GenericField10Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10Label"
+        ctrl.Text = "Generic Field 10"
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control699() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
+        Me.GenericField10Textbox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10Textbox"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control700() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField10RequiredCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10RequiredCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control701() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField10EncryptCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10EncryptCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control702() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td style=""text-align: center;"">")
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGenericField10HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
+        Me.GenericField10HideColumnCheckBox = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenericField10HideColumnCheckBox"
+        ctrl.Text = ""
+        Return ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control703() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td><td>")
+    End Function
+
 End Class
 End Namespace

@@ -52,7 +52,7 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
@@ -144,5 +144,160 @@ Namespace ASP
             Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 1113, 34026, False})
             Return ctrl
         End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            Me.__BuildControlTree(Me)
+            Me.AddWrappedFileDependencies(__fileDependencies)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As passwords_shared_editpasswordlist_aspx)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(Me.__BuildControl__control2())
+            __parser.AddParsedSubObject(Me.__BuildControl__control1())
+            __parser.AddParsedSubObject(Me.__BuildControl__control7())
+            __parser.AddParsedSubObject(Me.__BuildControlform1())
+            __parser.AddParsedSubObject(Me.__BuildControl__control32())
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control1() As Global.System.Web.UI.HtmlControls.HtmlHead
+            Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlHead = New Global.System.Web.UI.HtmlControls.HtmlHead("head")
+            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(Me.__BuildControl__control3())
+            __parser.AddParsedSubObject(Me.__BuildControl__control4())
+            __parser.AddParsedSubObject(Me.__BuildControl__control5())
+            __parser.AddParsedSubObject(Me.__BuildControllitHead())
+            __parser.AddParsedSubObject(Me.__BuildControl__control6())
+            __parser.AddParsedSubObject(Me.__BuildControlRadCodeBlock1())
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control7() As Global.System.Web.UI.LiteralControl
+            Return New Global.System.Web.UI.LiteralControl(vbCrLf & "<body>" & vbCrLf)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlform1() As Global.System.Web.UI.HtmlControls.HtmlForm
+            Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlForm = New Global.System.Web.UI.HtmlControls.HtmlForm()
+            Me.form1 = ctrl
+            ctrl.ID = "form1"
+            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(Me.__BuildControlRadTabStrip1())
+            __parser.AddParsedSubObject(Me.__BuildControlRadMultiPage1())
+            __parser.AddParsedSubObject(Me.__BuildControl__control8())
+            __parser.AddParsedSubObject(Me.__BuildControlSaveButton())
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRadTabStrip1() As Global.Telerik.Web.UI.RadTabStrip
+            Dim ctrl As Global.Telerik.Web.UI.RadTabStrip = New Global.Telerik.Web.UI.RadTabStrip()
+            Me.RadTabStrip1 = ctrl
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "RadTabStrip1"
+            ctrl.MultiPageID = "RadMultiPage1"
+            For Each text As String In New String() {"Password List Details", "Customize Fields", "Guide", "API Key"}
+                ctrl.Tabs.Add(New Global.Telerik.Web.UI.RadTab() With {.Text = text})
+            Next
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRadMultiPage1() As Global.Telerik.Web.UI.RadMultiPage
+            Dim ctrl As Global.Telerik.Web.UI.RadMultiPage = New Global.Telerik.Web.UI.RadMultiPage()
+            Me.RadMultiPage1 = ctrl
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "RadMultiPage1"
+            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(Me.__BuildControlPasswordListDetailsPage())
+            __parser.AddParsedSubObject(Me.__BuildControl__control388())
+            __parser.AddParsedSubObject(Me.__BuildControlCustomizeFieldsPage())
+            __parser.AddParsedSubObject(Me.__BuildControl__control729())
+            __parser.AddParsedSubObject(Me.__BuildControlGuidePage())
+            __parser.AddParsedSubObject(Me.__BuildControl__control734())
+            __parser.AddParsedSubObject(Me.__BuildControlAPIKeyPage())
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlAPIKeyPage() As Global.Telerik.Web.UI.RadPageView
+            Dim ctrl As Global.Telerik.Web.UI.RadPageView = New Global.Telerik.Web.UI.RadPageView()
+            Me.APIKeyPage = ctrl
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "APIKeyPage"
+            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(Me.__BuildControl__control735())
+            __parser.AddParsedSubObject(Me.__BuildControlAPIRestrictionsAlert())
+            __parser.AddParsedSubObject(Me.__BuildControl__control742())
+            __parser.AddParsedSubObject(Me.__BuildControlLabel2())
+            __parser.AddParsedSubObject(Me.__BuildControl__control743())
+            __parser.AddParsedSubObject(Me.__BuildControlAPIKey())
+            __parser.AddParsedSubObject(Me.__BuildControl__control744())
+            __parser.AddParsedSubObject(Me.__BuildControlGenerateNewKeyButton())
+            __parser.AddParsedSubObject(Me.__BuildControl__control746())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_RetrievePasswords())
+            __parser.AddParsedSubObject(Me.__BuildControl__control747())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_UpdatePasswords())
+            __parser.AddParsedSubObject(Me.__BuildControl__control748())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_AddPasswords())
+            __parser.AddParsedSubObject(Me.__BuildControl__control749())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_RetrieveHistory())
+            __parser.AddParsedSubObject(Me.__BuildControl__control750())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_ReturnBlankPasswords())
+            __parser.AddParsedSubObject(Me.__BuildControl__control751())
+            __parser.AddParsedSubObject(Me.__BuildControlAPI_ReturnBlankPasswordsGenericFields())
+            __parser.AddParsedSubObject(Me.__BuildControl__control752())
+            __parser.AddParsedSubObject(Me.__BuildControlAPIHashRequired())
+            __parser.AddParsedSubObject(Me.__BuildControl__control753())
+            __parser.AddParsedSubObject(Me.__BuildControlAPIReasonRequired())
+            __parser.AddParsedSubObject(Me.__BuildControl__control754())
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control754() As Global.System.Web.UI.LiteralControl
+            Return New Global.System.Web.UI.LiteralControl(" Mandatory Reason - a reason must be given when passwords are retrieved" & vbCrLf & "</fieldset>" & vbCrLf & "</div>" & vbCrLf)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control8() As Global.System.Web.UI.LiteralControl
+            Return New Global.System.Web.UI.LiteralControl(vbCrLf & "<br />" & vbCrLf)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlSaveButton() As Global.System.Web.UI.WebControls.Button
+            Dim ctrl As Global.System.Web.UI.WebControls.Button = New Global.System.Web.UI.WebControls.Button()
+            Me.SaveButton = ctrl
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "SaveButton"
+            ctrl.Text = "Save"
+            Return ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control32() As Global.System.Web.UI.LiteralControl
+            Return New Global.System.Web.UI.LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf)
+        End Function
+
+        Private Sub __RenderRadCodeBlock1(ByVal __w As Global.System.Web.UI.HtmlTextWriter, ByVal parameterContainer As Global.System.Web.UI.Control)
+            __w.Write(vbCrLf & "<script type=""text/javascript"">" & vbCrLf & _
+                "    function confirmFieldTypeChange(sender, args) {" & vbCrLf & _
+                "        if (!confirm('Changing the Field Type will clear the values of this Generic Field when you click Save. Continue?'))" & vbCrLf & _
+                "            args.set_cancel(true);" & vbCrLf & _
+                "    }" & vbCrLf & _
+                "    function showFieldSettings(field, type) {" & vbCrLf & _
+                "        document.getElementById('PasswordField' + field + 'Settings').style.display = type == '2' ? '' : 'none';" & vbCrLf & _
+                "        document.getElementById('SelectField' + field + 'Settings').style.display = type == '3' ? '' : 'none';" & vbCrLf & _
+                "        document.getElementById('RadioField' + field + 'Settings').style.display = type == '4' ? '' : 'none';" & vbCrLf & _
+                "    }" & vbCrLf)
+            For field As Integer = 1 To 10
+                __w.Write("    function showField" & field & "Settings(sender, args) { showFieldSettings(" & field & ", args.get_item().get_value()); }" & vbCrLf)
+            Next
+            __w.Write("</script>" & vbCrLf)
+        End Sub
     End Class
 End Namespace
