@@ -273,7 +273,7 @@ Public Class passwords_shared_editpasswordlist
         End SyncLock
         List = FindList(Request.QueryString("PasswordListID"))
         If List Is Nothing Then Throw New HttpException(404, "Password List " & Request.QueryString("PasswordListID") & " was not found.")
-        For Each row As DataRow In Data.Tables("PasswordList").Rows
+        For Each row As DataRow In Data.Tables("List").Rows
             If row IsNot List Then
                 For Each combo As RadComboBox In If(CStr(row("IsTemplate")) = "True", {CopyTemplate, CopyPermissionsTemplate}, {CopyPasswordList, CopyPermissionsPasswordList})
                     combo.Items.Add(New RadComboBoxItem() With {.Text = CStr(row("PasswordList")), .Value = CStr(row("PasswordListID"))})
@@ -286,8 +286,13 @@ Public Class passwords_shared_editpasswordlist
         If Not IsPostBack Then ShowList()
     End Sub
 
+    ' The page class keeps all its text in its builders; it has no string resource to read.
+    Protected Shadows Function ReadStringResource() As Object
+        Return Nothing
+    End Function
+
     Private Function FindList(id As String) As DataRow
-        For Each row As DataRow In Data.Tables("PasswordList").Rows
+        For Each row As DataRow In Data.Tables("List").Rows
             If CStr(row("PasswordListID")) = id Then Return row
         Next
         Return Nothing
