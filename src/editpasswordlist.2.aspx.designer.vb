@@ -1246,7 +1246,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordResetEnabled = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordResetEnabled"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1277,7 +1276,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.OneTimePasswords = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "OneTimePasswords"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1308,7 +1306,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.AllowExport = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AllowExport"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1339,7 +1336,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.TimeBasedAccessRequired = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "TimeBasedAccessRequired"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1370,7 +1366,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.MultipleApproversRequired = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "MultipleApproversRequired"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1457,7 +1452,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PreventPasswordReuseCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PreventPasswordReuseCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1487,7 +1481,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.DisableNotifications = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "DisableNotifications"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1502,7 +1495,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ForcePasswordGenerator = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ForcePasswordGenerator"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1517,7 +1509,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.HidePasswords = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "HidePasswords"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1532,7 +1523,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ShowGuide = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ShowGuide"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1547,7 +1537,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PreventDragDrop = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PreventDragDrop"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1578,7 +1567,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PreventBadPasswordUse = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PreventBadPasswordUse"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1609,7 +1597,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ProvideAccessReason = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ProvideAccessReason"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1624,7 +1611,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PreventExpiryDateModification = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PreventExpiryDateModification"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1639,7 +1625,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.SetExpiryDateOption = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "SetExpiryDateOption"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1669,7 +1654,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ExpiryDateResetOption = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ExpiryDateResetOption"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1699,7 +1683,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.AuthenticationPerSession = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AuthenticationPerSession"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1730,7 +1713,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ShowActiveDirectoryActions = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ShowActiveDirectoryActions"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1827,7 +1809,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.LinkToTemplate = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "LinkToTemplate"
-        ctrl.Text = ""
         Return ctrl
     End Function
 

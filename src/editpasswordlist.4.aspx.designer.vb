@@ -1328,7 +1328,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.DescriptionHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "DescriptionHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1343,7 +1342,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.AccountTypeCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AccountTypeCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1358,7 +1356,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.AccountTypeRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AccountTypeRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1373,7 +1370,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.AccountTypeHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AccountTypeHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1388,7 +1384,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.URLCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "URLCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1403,7 +1398,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.URLRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "URLRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1418,7 +1412,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.URLHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "URLHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1433,7 +1426,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1448,7 +1440,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1463,7 +1454,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1478,7 +1468,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordStrengthCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordStrengthCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1493,7 +1482,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordStrengthRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordStrengthRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1508,7 +1496,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.PasswordStrengthHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PasswordStrengthHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1523,7 +1510,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ExpiryDateCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ExpiryDateCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1538,7 +1524,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ExpiryDateRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ExpiryDateRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1553,7 +1538,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.ExpiryDateHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ExpiryDateHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1568,7 +1552,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.NotesCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "NotesCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1583,7 +1566,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.NotesRequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "NotesRequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1598,7 +1580,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.NotesHideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "NotesHideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1629,7 +1610,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField1CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField1CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1674,7 +1654,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField1RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField1RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1689,7 +1668,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField1EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField1EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1704,7 +1682,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField1HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField1HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1845,7 +1822,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField2CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField2CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1890,7 +1866,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField2RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField2RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1905,7 +1880,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField2EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField2EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -1920,7 +1894,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField2HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField2HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2061,7 +2034,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField3CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField3CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2106,7 +2078,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField3RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField3RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2121,7 +2092,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField3EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField3EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2136,7 +2106,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField3HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField3HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2277,7 +2246,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField4CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField4CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2322,7 +2290,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField4RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField4RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2337,7 +2304,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField4EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField4EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2352,7 +2318,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField4HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField4HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2493,7 +2458,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField5CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField5CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2538,7 +2502,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField5RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField5RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2553,7 +2516,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField5EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField5EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2568,7 +2530,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField5HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField5HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2709,7 +2670,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField6CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField6CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2754,7 +2714,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField6RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField6RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2769,7 +2728,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField6EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField6EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2784,7 +2742,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField6HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField6HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2925,7 +2882,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField7CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField7CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2970,7 +2926,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField7RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField7RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -2985,7 +2940,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField7EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField7EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3000,7 +2954,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField7HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField7HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3141,7 +3094,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField8CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField8CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3186,7 +3138,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField8RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField8RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3201,7 +3152,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField8EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField8EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3216,7 +3166,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField8HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField8HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3357,7 +3306,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField9CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3402,7 +3350,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField9RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3417,7 +3364,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField9EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3432,7 +3378,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField9HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3573,7 +3518,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField10CheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField10CheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3618,7 +3562,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField10RequiredCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField10RequiredCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3633,7 +3576,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField10EncryptCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField10EncryptCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
@@ -3648,7 +3590,6 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Me.GenericField10HideColumnCheckBox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField10HideColumnCheckBox"
-        ctrl.Text = ""
         Return ctrl
     End Function
 
