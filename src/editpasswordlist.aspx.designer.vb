@@ -286,7 +286,7 @@ Namespace ASP
         Private Sub __RenderRadCodeBlock1(ByVal __w As Global.System.Web.UI.HtmlTextWriter, ByVal parameterContainer As Global.System.Web.UI.Control)
             __w.Write(vbCrLf & "<script type=""text/javascript"">" & vbCrLf & _
                 "    function confirmFieldTypeChange(sender, args) {" & vbCrLf & _
-                "        if (!confirm('Changing the Field Type will clear the values of this Generic Field when you click Save. Continue?'))" & vbCrLf & _
+                "        if (!confirm('Change the Field Type of this Generic Field?'))" & vbCrLf & _
                 "            args.set_cancel(true);" & vbCrLf & _
                 "    }" & vbCrLf & _
                 "    function showFieldSettings(field, type) {" & vbCrLf & _
