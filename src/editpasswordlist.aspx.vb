@@ -361,10 +361,7 @@ Public Class passwords_shared_editpasswordlist
         SyncLock DataLock
             Data.WriteXml(DataFile)
         End SyncLock
-        For Each combo As RadComboBox In {CopyTemplate, CopyPasswordList, CopyPermissionsTemplate, CopyPermissionsPasswordList}
-            combo.SelectedValue = ""
-        Next
-        ShowList()
+        Response.Redirect(Request.RawUrl)
     End Sub
 
     Private Sub GenerateNewKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewKeyButton.Click

@@ -24,6 +24,8 @@ Public Class PageTests
         Assert.Equal({"2"}, Site.Options(page, "CopyPasswordList").Where(Function(value) value <> ""))
         Assert.Equal({"3"}, Site.Options(page, "CopyPermissionsTemplate").Where(Function(value) value <> ""))
         Assert.Equal({"2"}, Site.Options(page, "CopyPermissionsPasswordList").Where(Function(value) value <> ""))
+        Dim hidden As WebException = Assert.Throws(Of WebException)(Function() New WebClient().DownloadString("http://localhost:" & Site.Port & "/App_Data/PasswordLists.xml"))
+        Assert.Equal(HttpStatusCode.Forbidden, CType(hidden.Response, HttpWebResponse).StatusCode)
     End Sub
 
     <Fact>
@@ -92,9 +94,11 @@ Public Class PageTests
 
     <Fact>
     Public Sub CopyTakesSettingsAndPermissionsFromATemplateOrAList()
-        Site.Post("1", Site.Open("1"), "CopyTemplate", "3", "CopyPermissionsTemplate", "3", "SaveButton", "Save")
+        Dim copied As String = Site.Post("1", Site.Open("1"), "CopyTemplate", "3", "CopyPermissionsTemplate", "3", "SaveButton", "Save")
+        Site.Post("1", copied, "SaveButton", "Save")
         Dim form As Dictionary(Of String, String) = Site.Form(Site.Open("1"))
         Assert.Equal("Network Devices", form("PasswordList"))
+        Assert.False(form.ContainsKey("AllowExport"))
         Assert.Equal("on", form("OneTimePasswords"))
         Assert.Equal("5", form("PreventPasswordReuse"))
         Assert.Equal("4", form("GenField1FieldType"))

@@ -5,7 +5,7 @@ Public Class Site
 
     Private Shared ReadOnly Source As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "src"))
     Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "editpasswordlist-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly Port As Integer
+    Public ReadOnly Port As Integer
     Private ReadOnly Server As Process
 
     Public Sub New()

@@ -35,7 +35,11 @@ Public Class Host
         Return Nothing
     End Function
 
+    ' The site's folders that xsp4 keeps from the browser: its assemblies and its data.
+    Private Shared ReadOnly Hidden As String() = {"bin", "app_data"}
+
     Public Function Process(verb As String, page As String, query As String, names As String(), values As String(), body As Byte()) As Object()
+        If Array.IndexOf(Hidden, page.Split("/"c)(0).ToLowerInvariant()) >= 0 Then Return New Object() {403, New String() {}, New String() {}, Text.Encoding.ASCII.GetBytes("Forbidden.")}
         Dim request As New Worker(verb, page, query, names, values, body)
         HttpRuntime.ProcessRequest(request)
         request.Done.WaitOne()
