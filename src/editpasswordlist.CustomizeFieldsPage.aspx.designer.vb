@@ -1322,6 +1322,313 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         __BuildControlCustomizeFieldsPage = ctrl
     End Function
 
+    '''<summary>
+    '''__BuildControl__control389 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control389() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+                "                            <div style=""padding: 10px;"">" & vbCrLf & _
+                "                                Below you can specify which fields are available, which ones are required fields, and select one or more Generic Fields and configure <br />their options accordingly.<br />" & vbCrLf & _
+                "                            </div>" & vbCrLf & vbCrLf & _
+                "                            <div class=""title"" style=""padding-left: 10px;"">Standard Fields</div>" & vbCrLf & _
+                "                            <div style=""padding-left: 10px; padding-right: 10px;"">" & vbCrLf & _
+                "                            <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"" style=""padding-left: 10px; padding-right: 10px;"">" & vbCrLf & _
+                "                                <tr>" & vbCrLf & _
+                "                                    <td style=""width: 300px;"">Field Name</td>" & vbCrLf & _
+                "                                    <td style=""width: 70px; text-align: center;"">Required</td>" & vbCrLf & _
+                "                                    <td style=""width: 95px; text-align: center;"">Hide Column&nbsp;")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 104601, 931, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlHintImage control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlHintImage() As Global.System.Web.UI.WebControls.Image
+        Dim __ctrl As Global.System.Web.UI.WebControls.Image
+
+        Me.HintImage = New Global.System.Web.UI.WebControls.Image
+        __ctrl = Me.HintImage
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "HintImage"
+
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("src", "/images/black-information-16.png")
+
+        __ctrl.ToolTip = "If selected, the column will not be visible in the grid to all users on the Password List page."
+
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 13px; height: 13px; border-style: none; margin-bottom: -2px;")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105532, 264, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control390 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control390() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td>")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105796, 124, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Enabled = False
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 105920, 89, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control391 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control391() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Title</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106009, 86, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleRequiredCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        __ctrl.Enabled = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106095, 97, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control392 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control392() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106192, 75, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlTitleHideColumnCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlTitleHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.TitleHideColumnCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.TitleHideColumnCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "TitleHideColumnCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = False
+        __ctrl.Enabled = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106267, 100, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control393 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control393() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td class=""alternateRow"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106367, 145, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106512, 75, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control394 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control394() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;User Name</td>" & vbCrLf & "                                    <td class=""alternateRow"" style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106587, 111, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameRequiredCheckBox"
+        __ctrl.Text = ""
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106698, 69, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control395 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control395() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td class=""alternateRow"" style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106767, 96, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlUserNameHideColumnCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlUserNameHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.UserNameHideColumnCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.UserNameHideColumnCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "UserNameHideColumnCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = False
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106863, 87, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control396 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control396() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                <tr>" & vbCrLf & "                                    <td>")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 106950, 124, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlDescriptionCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlDescriptionCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.DescriptionCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.DescriptionCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DescriptionCheckBox"
+        __ctrl.Text = ""
+        __ctrl.Checked = True
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107074, 78, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control397 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control397() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Description</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107152, 92, True)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControlDescriptionRequiredCheckBox control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlDescriptionRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Dim __ctrl As Global.System.Web.UI.WebControls.CheckBox
+
+        Me.DescriptionRequiredCheckBox = New Global.System.Web.UI.WebControls.CheckBox
+        __ctrl = Me.DescriptionRequiredCheckBox
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DescriptionRequiredCheckBox"
+        __ctrl.Text = ""
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107244, 72, False)
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control398 control.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control398() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                    <td style=""text-align: center;"">")
+        Me.__PageInspector_SetTraceData(__ctrl, Nothing, 107316, 75, True)
+        Return __ctrl
+
+    End Function
+
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDescriptionHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As Global.System.Web.UI.WebControls.CheckBox = New Global.System.Web.UI.WebControls.CheckBox()
