@@ -32,8 +32,7 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control731(ByVal __ctrl As Telerik.Web.UI.EditorCssFileCollection)
-        Dim __ctrl1 As Telerik.Web.UI.EditorCssFile = Me.__BuildControl__control732()
-        CType(__ctrl, Telerik.Web.StronglyTypedStateManagedCollection(Of Telerik.Web.UI.EditorCssFile)).Add(__ctrl1)
+        __ctrl.Add(Me.__BuildControl__control732())
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -41,8 +40,8 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Dim __ctrl As Telerik.Web.UI.RadEditor
         __ctrl = New Telerik.Web.UI.RadEditor()
         Me.RadEditor1 = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, System.Web.UI.Control).ID = "RadEditor1"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RadEditor1"
         __ctrl.Skin = "Metro"
         __ctrl.Height = New System.Web.UI.WebControls.Unit(400.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.AutoResizeHeight = False
@@ -51,7 +50,7 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbarBasic.xml"
         __ctrl.ToolbarMode = CType(1, Telerik.Web.UI.EditorToolbarMode)
         __ctrl.EnableResize = False
-        CType(__ctrl, Telerik.Web.UI.RadWebControl).BorderStyle = System.Web.UI.WebControls.BorderStyle.None
+        __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.None
         __ctrl.StripFormattingOnPaste = CType(128, Telerik.Web.UI.EditorStripFormattingOptions)
         __ctrl.EditModes = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.EditModes), 5), Telerik.Web.UI.EditModes)
         __ctrl.ContentFilters = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.EditorFilters), 98947), Telerik.Web.UI.EditorFilters)
@@ -73,17 +72,12 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Dim __ctrl As Telerik.Web.UI.RadPageView
         __ctrl = New Telerik.Web.UI.RadPageView()
         Me.GuidePage = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, System.Web.UI.Control).ID = "GuidePage"
-        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control730()
-        Dim __ctrl2 As Telerik.Web.UI.RadEditor
-        Dim __ctrl3 As System.Web.UI.LiteralControl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "GuidePage"
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(__ctrl1)
-        __ctrl2 = Me.__BuildControlRadEditor1()
-        __parser.AddParsedSubObject(__ctrl2)
-        __ctrl3 = Me.__BuildControl__control733()
-        __parser.AddParsedSubObject(__ctrl3)
+        __parser.AddParsedSubObject(Me.__BuildControl__control730())
+        __parser.AddParsedSubObject(Me.__BuildControlRadEditor1())
+        __parser.AddParsedSubObject(Me.__BuildControl__control733())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 174273, 881, False})
         Return __ctrl
     End Function
@@ -122,9 +116,8 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top;")
-        Dim __ctrl1 As System.Web.UI.WebControls.Image = Me.__BuildControlAPIRestrictionsAlertImage()
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(Me.__BuildControlAPIRestrictionsAlertImage())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 176020, 156, False})
         Return __ctrl
     End Function
@@ -142,19 +135,16 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top;")
-        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control741()
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control741())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 176218, 141, False})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control738(ByVal __ctrl As System.Web.UI.HtmlControls.HtmlTableCellCollection)
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControl__control739()
-        __ctrl.Add(__ctrl1)
-        Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControl__control740()
-        __ctrl.Add(__ctrl2)
+        __ctrl.Add(Me.__BuildControl__control739())
+        __ctrl.Add(Me.__BuildControl__control740())
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -168,8 +158,7 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control736(ByVal __ctrl As System.Web.UI.HtmlControls.HtmlTableRowCollection)
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControl__control737()
-        __ctrl.Add(__ctrl1)
+        __ctrl.Add(Me.__BuildControl__control737())
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -249,9 +238,8 @@ Partial Public Class passwords_shared_editpasswordlist_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "GenerateNewKeyButton"
         __ctrl.CssClass = "stLink2"
-        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control745()
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control745())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177332, 109, False})
         Return __ctrl
     End Function

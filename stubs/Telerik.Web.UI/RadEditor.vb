@@ -1,12 +1,4 @@
 ' Stand-in for Telerik.Web.UI: the editor is a <textarea> that posts its content back.
-Namespace Telerik.Web
-
-    Public Class StronglyTypedStateManagedCollection(Of T)
-        Inherits System.Collections.ObjectModel.Collection(Of T)
-    End Class
-
-End Namespace
-
 Namespace Telerik.Web.UI
 
     Public Enum EditModes
@@ -34,7 +26,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class EditorCssFileCollection
-        Inherits Telerik.Web.StronglyTypedStateManagedCollection(Of EditorCssFile)
+        Inherits System.Collections.ObjectModel.Collection(Of EditorCssFile)
     End Class
 
     Public Class RadEditor
