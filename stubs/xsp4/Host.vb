@@ -20,10 +20,10 @@ Public Class Host
             Dim names As String() = request.Headers.AllKeys
             Dim values As String() = Array.ConvertAll(names, Function(name) request.Headers(name))
             Dim answer As Object() = site.Process(request.HttpMethod, request.Url.AbsolutePath.TrimStart("/"c), request.Url.Query.TrimStart("?"c), names, values, body.ToArray())
-            Dim names2 As String() = CType(answer(1), String()), values2 As String() = CType(answer(2), String()), output As Byte() = CType(answer(3), Byte())
+            Dim answerNames As String() = CType(answer(1), String()), answerValues As String() = CType(answer(2), String()), output As Byte() = CType(answer(3), Byte())
             context.Response.StatusCode = CInt(answer(0))
-            For i As Integer = 0 To names2.Length - 1
-                If names2(i) <> "Content-Length" AndAlso names2(i) <> "Transfer-Encoding" Then context.Response.Headers.Add(names2(i), values2(i))
+            For i As Integer = 0 To answerNames.Length - 1
+                If answerNames(i) <> "Content-Length" AndAlso answerNames(i) <> "Transfer-Encoding" Then context.Response.Headers.Add(answerNames(i), answerValues(i))
             Next
             context.Response.ContentLength64 = output.Length
             context.Response.OutputStream.Write(output, 0, output.Length)
