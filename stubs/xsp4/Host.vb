@@ -93,9 +93,7 @@ Public Class Worker
     End Function
 
     Public Overrides Function GetKnownRequestHeader(index As Integer) As String
-        Dim value As String = Nothing
-        Headers.TryGetValue(GetKnownRequestHeaderName(index), value)
-        Return value
+        Return GetUnknownRequestHeader(GetKnownRequestHeaderName(index))
     End Function
 
     Public Overrides Function GetUnknownRequestHeader(name As String) As String
